@@ -1,0 +1,4 @@
+Public Class frmDetail
+    Inherits frmPayment
+
+End Class
