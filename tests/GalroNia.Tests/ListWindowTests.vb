@@ -7,11 +7,15 @@ Public Class ListWindowTests
         Login(Mobile, Pin)
     End Sub
 
-    <Fact>
-    Public Sub CreditListShowsTheTransfersThatCreditedTheUser()
+    Private Shared Sub TransferToADownlineAndRevertPartOfIt()
         Register("Ravi", "9000000002")
         Transfer("9000000002", "100")
         Revert("9000000002", "30")
+    End Sub
+
+    <Fact>
+    Public Sub CreditListShowsTheTransfersThatCreditedTheUser()
+        TransferToADownlineAndRevertPartOfIt()
         Assert.Empty(Boxes(AddressOf ObjMDI.btnCreditList.PerformClick))
         Assert.Equal("Credit List", ObjDetail.Text)
         Dim shown As String() = Rows(ObjDetail.dgvdetail)
@@ -21,9 +25,7 @@ Public Class ListWindowTests
 
     <Fact>
     Public Sub DebitListShowsTheTransfersThatDebitedTheUser()
-        Register("Ravi", "9000000002")
-        Transfer("9000000002", "100")
-        Revert("9000000002", "30")
+        TransferToADownlineAndRevertPartOfIt()
         Assert.Empty(Boxes(AddressOf ObjMDI.btnDebitList.PerformClick))
         Assert.Equal("Debit List", ObjDetail.Text)
         Dim shown As String() = Rows(ObjDetail.dgvdetail)

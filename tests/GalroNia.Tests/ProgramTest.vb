@@ -76,11 +76,11 @@ Public MustInherit Class ProgramTest
     ''' <summary>Opens a panel of the main window with its button, fills its boxes and presses its Ok.</summary>
     Protected Shared Function Panel(ByVal opener As Button, ByVal ok As Button, ByVal ParamArray fields() As String) As List(Of String)
         opener.PerformClick()
-        Dim boxes As TextBox() = ok.Parent.Controls.OfType(Of TextBox).OrderBy(Function(box) box.TabIndex).ToArray()
+        Dim inputs As TextBox() = ok.Parent.Controls.OfType(Of TextBox).OrderBy(Function(input) input.TabIndex).ToArray()
         For i As Integer = 0 To fields.Length - 1
-            boxes(i).Text = fields(i)
+            inputs(i).Text = fields(i)
         Next
-        Return ProgramTest.Boxes(AddressOf ok.PerformClick)
+        Return Boxes(AddressOf ok.PerformClick)
     End Function
 
     Protected Shared Function Register(ByVal name As String, ByVal number As String) As List(Of String)
