@@ -107,6 +107,8 @@ Module MainModule
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message + vbCrLf + ex.StackTrace, , "Error in MakeWebRechargeRequest")
+            Finally
+                If Not IsNothing(Response) Then Response.Close()
             End Try
 
         End If
@@ -136,6 +138,8 @@ Module MainModule
             Catch ex As Exception
                 MsgBox(ex.Message + vbCrLf + ex.StackTrace, , "Error in MakeWebLoginRequest")
                 Return False
+            Finally
+                If Not IsNothing(Response) Then Response.Close()
             End Try
         Else
         End If
@@ -189,6 +193,8 @@ Module MainModule
             Catch ex As Exception
                 MsgBox(ex.Message + vbCrLf + ex.StackTrace, , "Error in MakeWebRequest")
                 Return ""
+            Finally
+                If Not IsNothing(Response) Then Response.Close()
             End Try
 
         Else

@@ -32,6 +32,7 @@ Public Class MDIParent1
                     Application.ExitThread()
                     Application.Exit()
                 ElseIf DialogResult = Windows.Forms.DialogResult.No Then
+                    flag = True
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message & vbNewLine & ex.StackTrace, , "Error in Logout")
@@ -40,9 +41,10 @@ Public Class MDIParent1
     End Sub
     Private Sub MDIParent1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The prompt appears only while flag is True; once CloseApplication has cleared it,
-        ' closing goes ahead without asking.
+        ' closing goes ahead without asking. A No answer sets flag again and cancels the close.
         If flag Then
             CloseApplication()
+            e.Cancel = flag
         End If
     End Sub
     ''' <summary>
@@ -419,7 +421,7 @@ Public Class MDIParent1
                 ' as "abcd".
                 tmpUserStr = tmpUserStr.Replace(" ", "")
                 tmpUserStr.Trim()
-                requestStr = "Reg " & tmpUserStr & " " & txtumobileno.Text & " " & "1234"
+                requestStr = "Reg " & tmpUserStr & " " & txtumobileno.Text & " " & PinNo
                 SendMessageToServices(requestStr, "Normal")
                 If MainReturnStr <> "" Then
                     MsgBox(MainReturnStr, , "Registration")

@@ -47,8 +47,8 @@ Module Gateway
         If mob Is Nothing OrElse words.Length = 0 OrElse Not Accounts.TryGetValue(mob, user) Then Return "Unknown mobile number"
         Dim command As String = words(0).ToUpper()
         If command = "NEWS" Then Return "([{""val"":""" & News & """}])"
-        If command = "REG" Then Return Register(user, words)
         If words(words.Length - 1) <> user.Pin Then Return "Invalid PIN"
+        If command = "REG" Then Return Register(user, words)
         Select Case command
             Case "LOGIN"
                 Return "True"
@@ -95,10 +95,11 @@ Module Gateway
         Return "Unknown command " & words(0)
     End Function
 
+    ' The PIN that ends a Reg command is the sender's, as in every command; the gateway picks the new account's.
     Function Register(ByVal user As Account, ByVal words() As String) As String
         If words.Length <> 4 Then Return "Format: Reg <name> <mobile> <pin>"
         If Accounts.ContainsKey(words(2)) Then Return "Mobile number " & words(2) & " is already registered"
-        Accounts(words(2)) = New Account With {.Name = words(1), .Mobile = words(2), .Pin = words(3), .Parent = user.Mobile}
+        Accounts(words(2)) = New Account With {.Name = words(1), .Mobile = words(2), .Pin = New Random().Next(1000, 10000).ToString(), .Parent = user.Mobile}
         Return "User " & words(1) & " registered with mobile number " & words(2)
     End Function
 

@@ -24,9 +24,10 @@ Public Class LoginTests
     End Sub
 
     <Fact>
-    Public Sub LogoutAsksAndNoKeepsTheMainWindow()
+    Public Sub LogoutOrClosingAsksAndNoKeepsTheMainWindow()
         Login(Mobile, Pin)
         Assert.Equal({"Confirm: Do you really want to close application?"}, Boxes(AddressOf ObjMDI.btnLogout.PerformClick, DialogResult.No))
+        Assert.Equal({"Confirm: Do you really want to close application?"}, Boxes(AddressOf ObjMDI.Close, DialogResult.No))
         Assert.True(ObjMDI.Visible)
     End Sub
 End Class

@@ -11,7 +11,7 @@ Public MustInherit Class ProgramTest
     Implements IDisposable
 
     Protected Const Mobile As String = "9000000001"
-    Protected Const Pin As String = "1234"
+    Protected Const Pin As String = "4321"
     Protected Const News As String = "Offers today"
     Private ReadOnly gateway As Process
 
