@@ -48,10 +48,11 @@ Module Gateway
         Dim command As String = words(0).ToUpper()
         If command = "NEWS" Then Return "([{""val"":""" & News & """}])"
         If words(words.Length - 1) <> user.Pin Then Return "Invalid PIN"
-        If command = "REG" Then Return Register(user, words)
         Select Case command
             Case "LOGIN"
                 Return "True"
+            Case "REG"
+                Return Register(user, words)
             Case "RR", "STV", "DTH"
                 If words.Length <> 5 Then Return "Format: " & command & " <operator> <mobile> <amount> <pin>"
                 Return Recharge(user, If(command = "RR", "Recharge", command), words(1), words(2), words(3))
