@@ -51,7 +51,7 @@ Public Class MDIParent1
     ''' flag is set again here so every Logout click shows the prompt, even after an earlier prompt
     ''' cleared it.
     ''' </summary>
-    Private Sub btnSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLogout.Click
+    Private Sub btnLogout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLogout.Click
         flag = True
         CloseApplication()
     End Sub
