@@ -1,6 +1,6 @@
 Imports XMsgLib.Dlg
 Public Class MDIParent1
-    Private flag As Boolean
+    Private confirmClose As Boolean
     Private Sub MDIParent1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' NewsStr keeps this welcome text until a non-empty feed replaces it.
@@ -9,8 +9,8 @@ Public Class MDIParent1
             Me.PanelPayment.Hide()
             Me.PanelDownlineBalance.Hide()
             Me.PanelUser.Hide()
-            ' Setting flag enables the close confirmation for the first close attempt.
-            flag = True
+            ' Setting confirmClose enables the close confirmation for the first close attempt.
+            confirmClose = True
             Me.rbrecharge.Checked = True
             txtmobileno.Focus()
         Catch ex As Exception
@@ -18,10 +18,10 @@ Public Class MDIParent1
         End Try
     End Sub
     Public Sub CloseApplication()
-        ' flag is cleared before the prompt so that the FormClosing raised by Application.Exit
+        ' confirmClose is cleared before the prompt so that the FormClosing raised by Application.Exit
         ' does not call back in and ask a second time.
-        If flag Then
-            flag = False
+        If confirmClose Then
+            confirmClose = False
             Try
                 Me.DialogResult = MessageBox.Show("Do you really want to close application?", _
                    "Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -32,7 +32,7 @@ Public Class MDIParent1
                     Application.ExitThread()
                     Application.Exit()
                 ElseIf DialogResult = Windows.Forms.DialogResult.No Then
-                    flag = True
+                    confirmClose = True
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message & vbNewLine & ex.StackTrace, , "Error in Logout")
@@ -40,19 +40,19 @@ Public Class MDIParent1
         End If
     End Sub
     Private Sub MDIParent1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' The prompt appears only while flag is True; once CloseApplication has cleared it,
-        ' closing goes ahead without asking. A No answer sets flag again and cancels the close.
-        If flag Then
+        ' The prompt appears only while confirmClose is True; once CloseApplication has cleared it,
+        ' closing goes ahead without asking. A No answer sets confirmClose again and cancels the close.
+        If confirmClose Then
             CloseApplication()
-            e.Cancel = flag
+            e.Cancel = confirmClose
         End If
     End Sub
     ''' <summary>
-    ''' flag is set again here so every Logout click shows the prompt, even after an earlier prompt
+    ''' confirmClose is set again here so every Logout click shows the prompt, even after an earlier prompt
     ''' cleared it.
     ''' </summary>
     Private Sub btnLogout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLogout.Click
-        flag = True
+        confirmClose = True
         CloseApplication()
     End Sub
     Private Sub btnBalanceEnq_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBalanceEnq.Click
