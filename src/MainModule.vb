@@ -130,18 +130,13 @@ Module MainModule
                 ReturnStr = sr.ReadToEnd()
                 sr.Close()
                 ReturnStr = Trim(ReturnStr)
-                If ReturnStr <> "" Then
-                    Return (ReturnStr)
-                Else
-                    Return ReturnStr
-                End If
+                Return ReturnStr
             Catch ex As Exception
                 MsgBox(ex.Message + vbCrLf + ex.StackTrace, , "Error in MakeWebLoginRequest")
                 Return False
             Finally
                 If Not IsNothing(Response) Then Response.Close()
             End Try
-        Else
         End If
 
 
@@ -197,7 +192,6 @@ Module MainModule
                 If Not IsNothing(Response) Then Response.Close()
             End Try
 
-        Else
         End If
 
     End Function

@@ -175,9 +175,7 @@ Public Class MDIParent1
     Private Sub ReadNews()
         Try
             Dim myHttpWebRequest As System.Net.WebRequest
-            Dim tmpRequestStr As String = "http://api.example:8090/SmsRechargeRequest?Mob=<mobile_number>&message=News&source=GPRSAPP"
-            Dim requestStr As String
-            requestStr = tmpRequestStr
+            Dim requestStr As String = "http://api.example:8090/SmsRechargeRequest?Mob=<mobile_number>&message=News&source=GPRSAPP"
             ' The placeholder in the template is replaced with the logged-in user's number before
             ' the request is made.
             requestStr = requestStr.Replace("<mobile_number>", UserMobileNo)
@@ -205,11 +203,9 @@ Public Class MDIParent1
                 ' Short news is padded with spaces to 100 characters so the rotation shows a gap
                 ' before the text repeats, e.g. 40 characters get 60 spaces. Longer text is left
                 ' unpadded.
-                Dim j As Integer = Len(NewsStr)
-                If j < 100 Then
-                    Dim i As Integer
-                    i = 100 - j
-                    NewsStr = NewsStr & Space(i)
+                Dim newsLength As Integer = Len(NewsStr)
+                If newsLength < 100 Then
+                    NewsStr = NewsStr & Space(100 - newsLength)
                 End If
                 txtnews.Text = NewsStr
             End If
@@ -459,7 +455,6 @@ Public Class MDIParent1
         DlgMgr.DlgMonitorEnabled = True
         MessageBox.Show("This is a test!", "Extended MessageBox .NET Assembly", _
             MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
-        Dim dgt As DlgMgr
     End Sub
 
 
