@@ -117,7 +117,7 @@ Public Class MDIParent1
                 MsgBox("Enter Amount", , "Can't Empty")
                 txtamount.Focus()
             Else
-                Dim returnStr As String = ""
+                Dim requestStr As String = ""
                 ' The number is copied to the search box before the inputs are cleared, so its
                 ' status can be looked up right after the recharge.
                 txtsmobileno.Text = txtmobileno.Text
@@ -129,10 +129,10 @@ Public Class MDIParent1
                 ElseIf rbdth.Checked Then
                     PassRechtype = "DTH"
                 End If
-                ' The reply from the HTTP recharge request is passed on to MakeWebRechargeRequest
+                ' MakeHttpRechargeRequest only builds the command text; MakeWebRechargeRequest sends it
                 ' together with the same operator, type, amount and number.
-                returnStr = MakeHttpRechargeRequest(PassOperatorName, txtamount.Text, txtmobileno.Text, PassRechtype)
-                MakeWebRechargeRequest(UserMobileNo, returnStr, PassOperatorName, PassRechtype, txtamount.Text, txtmobileno.Text)
+                requestStr = MakeHttpRechargeRequest(PassOperatorName, txtamount.Text, txtmobileno.Text, PassRechtype)
+                MakeWebRechargeRequest(UserMobileNo, requestStr, PassOperatorName, PassRechtype, txtamount.Text, txtmobileno.Text)
                 ' The inputs are cleared whatever the outcome of the two requests.
                 txtmobileno.Clear()
                 cmbcompany.Text = ""
