@@ -15,7 +15,7 @@ Module MainModule
     Public ResponseAnswer As String
     Public MessageTo As String
     Public PinNo As String
-    Public webTimeout As String
+    Public webTimeout As Integer
     Public WebReq As WebRequest
     Public Response As HttpWebResponse
     Public st As Stream
